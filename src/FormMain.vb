@@ -1010,4 +1010,596 @@ Partial Public Class FormMain
         InitializeComponentPart4()
     End Sub
 
+    ' Frequency units run Hz, kHz, MHz and time units S, mS, uS, nS, each from 1 as in MyVar.
+    Private ReadOnly FreqNames() As String = {"", "Hz", "kHz", "MHz"}
+    Private ReadOnly TimeNames() As String = {"", "S", "mS", "uS", "nS"}
+    Private ReadOnly SpiDividers() As Integer = {1, 2, 3, 4, 5, 6, 7, 8, 12, 16, 20, 24, 28, 32, 48, 64, 80, 96, 112, 128, 192, 256, 320, 384, 448, 512}
+    ' The last good frequency typed for each timer tab's external pin, in Hz.
+    Private ExtFreqT16 As Double = 70000000
+    Private ExtFreqT32 As Double = 70000000
+
+    Private Sub FormMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ComboBoxType.Items.AddRange(New Object() {"PIC24F 16MIPS", "PIC24H 40MIPS", "PIC24E 70MIPS"})
+        ComboBoxPOST.Items.AddRange(New Object() {"2", "4", "8"})
+        ComboBoxDOZE.Items.AddRange(New Object() {"1:1", "1:2", "1:4", "1:8", "1:16", "1:32", "1:64", "1:128"})
+        ComboBoxSource.Items.AddRange(New Object() {"Fp", "TxCK"})
+        ComboBoxSourceX.Items.AddRange(New Object() {"Fp", "TxCK"})
+        ComboBoxUARTSp.Items.AddRange(New Object() {"1200", "2400", "4800", "9600", "19200", "38400", "57600", "115200", "230400", "250000 DMX512", "460800", "921600"})
+        ComboBoxUMode.Items.AddRange(New Object() {"8-Bit, NO Parity", "8-Bit, EVEN Parity", "8-Bit, ODD Parity", "9-Bit, NO Parity"})
+        ComboBoxSPIMode.Items.AddRange(New Object() {"Master", "Slave"})
+        ComboBoxSPISS.Items.AddRange(New Object() {"Disable", "Enable"})
+        ComboPwmTimer.Items.AddRange(New Object() {"TMR2", "TMR3"})
+
+        ComboBoxType.SelectedIndex = MyVar.MIPS70 - 1
+        MyVar.VidMainFr = MyVar.mHz
+        MyVar.VidF = MyVar.Hz
+        MyVar.VidT = MyVar.Sec
+        MyVar.VidFXY = MyVar.Hz
+        MyVar.VidTXY = MyVar.Sec
+        MyVar.VidFrSPI = MyVar.mHz
+        MyVar.VidFrePwm = MyVar.Hz
+        MyVar.VidPerPWM = MyVar.Sec
+        RadioButtonT1.Checked = True
+        ComboBoxSource.SelectedIndex = 0
+        ComboBoxPrescaler.SelectedIndex = 0
+        RadioButtonT23.Checked = True
+        ComboBoxSourceX.SelectedIndex = 0
+        ComboBoxPrescalerX.SelectedIndex = 0
+        ResetOsc()
+        ResetUART()
+        ResetSPI()
+        ResetPWM()
+        MyVar.Init = True
+        ShowChoice()
+    End Sub
+
+    Private Sub FormMain_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        ' A form made anew after this one must be built before its handlers work again.
+        MyVar.Init = False
+    End Sub
+
+#Region "Shared helpers"
+    ''' <summary>
+    ''' Shows a frequency in Hz, or a time in seconds, in the unit given: to six significant digits,
+    ''' or in the format given.
+    ''' </summary>
+    Private Function InUnit(ByVal value As Double, ByVal unit As Byte, ByVal isTime As Boolean, Optional ByVal format As String = Nothing) As String
+        value = If(isTime, value * 1000 ^ (unit - MyVar.Sec), value / 1000 ^ (unit - MyVar.Hz))
+        If format IsNot Nothing Then Return value.ToString(format)
+        If value = 0 OrElse Double.IsInfinity(value) OrElse Double.IsNaN(value) Then Return value.ToString()
+        Dim digits As Integer = 5 - CInt(Math.Floor(Math.Log10(Math.Abs(value))))
+        Return Math.Round(value, Math.Max(0, Math.Min(15, digits))).ToString("0.###############")
+    End Function
+
+    ''' <summary>
+    ''' Steps a unit button to its next unit, Hz, kHz, MHz or S, mS, uS, nS, and round again.
+    ''' </summary>
+    Private Sub NextUnit(ByRef unit As Byte, ByVal button As Button, ByVal isTime As Boolean)
+        Dim names() As String = If(isTime, TimeNames, FreqNames)
+        unit = CByte(unit Mod (names.Length - 1) + 1)
+        button.Text = names(unit)
+    End Sub
+
+    ''' <summary>
+    ''' One register line in the chosen compiler's syntax: a 16-bit binary value, or a plain number.
+    ''' </summary>
+    Private Function RegLine(ByVal name As String, ByVal value As Integer, Optional ByVal binary As Boolean = True) As String
+        Dim text As String = value.ToString()
+        If binary Then text = New String() {"", "&b", "0b", "%"}(MyVar.Compiler) & Convert.ToString(value, 2).PadLeft(16, "0"c)
+        Return "    " & name & " = " & text & If(MyVar.Compiler = MyVar.Cc, ";", "") & vbCrLf
+    End Function
+
+    Private Function Comment(ByVal text As String) As String
+        Return If(MyVar.Compiler = MyVar.Cc, "//", "'") & "  " & text & vbCrLf
+    End Function
+
+    ''' <summary>
+    ''' Reads a positive number; an empty, zero or non-numeric text returns False and leaves value as
+    ''' it was.
+    ''' </summary>
+    Private Function ReadNumber(ByVal text As String, ByRef value As Double) As Boolean
+        Dim number As Double
+        If Not Double.TryParse(text, number) OrElse Not (number > 0) OrElse Double.IsInfinity(number) Then Return False
+        value = number
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' The number, from 1, of the checked radio among those given; 0 when none is.
+    ''' </summary>
+    Private Function CheckedNr(ByVal ParamArray radios() As RadioButton) As Integer
+        Return Array.FindIndex(radios, Function(r) r.Checked) + 1
+    End Function
+
+    ''' <summary>
+    ''' Moves a track bar by the step on the button's caption ("&lt;-10", "10-&gt;", "-1", "+1"),
+    ''' stopping at its ends.
+    ''' </summary>
+    Private Sub MoveTrack(ByVal track As TrackBar, ByVal button As Object)
+        Dim delta As Integer = CInt(Val(CType(button, Button).Text.Replace("<-", "-").Replace("->", "").Replace("+", "")))
+        track.Value = Math.Max(track.Minimum, Math.Min(track.Maximum, track.Value + delta))
+    End Sub
+#End Region
+
+#Region "Compiler, language and status bar"
+    ''' <summary>
+    ''' Shows the choice of the welcome dialog: captions, flag, compiler name and every tab's code.
+    ''' </summary>
+    Private Sub ShowChoice()
+        MyLanguage.RefreshLanguage()
+        LabelLang.Text = New String() {"", "Firewing Basic", """C"" Language", "MikroBasic"}(MyVar.Compiler)
+        CalcAll()
+    End Sub
+
+    Private Sub LabelLang_Click(ByVal sender As Object, ByVal e As EventArgs) Handles LabelLang.Click, PictureENG.Click, PictureUKR.Click, PictureRUS.Click
+        WelcomeForm.ShowDialog()
+        ShowChoice()
+    End Sub
+
+    Private Sub ToolStripStatusLabel3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripStatusLabel3.Click
+        MsgBox("PIC24 Calculator" & vbCrLf & ToolStripStatusLabelVers.Text, MsgBoxStyle.Information, ToolStripStatusLabel3.Text)
+    End Sub
+
+    Private Sub ToolStripStatusLabel6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripStatusLabel6.Click
+        Me.Close()
+    End Sub
+
+    Private Sub ButtonCopy_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonCopy.Click, ButtonCopy32.Click, ButtonCopyOsc.Click, ButtonCopyUART.Click, ButtonCopySPI.Click, ButtonCopyPWM.Click
+        Dim buttons() As Button = {ButtonCopy, ButtonCopy32, ButtonCopyOsc, ButtonCopyUART, ButtonCopySPI, ButtonCopyPWM}
+        Dim boxes() As TextBox = {TextBoxOut, TextBoxOutXY, TextBoxOscilator, TextBoxUART, TextBoxSPI, TextBoxPWM}
+        Clipboard.SetText(boxes(Array.IndexOf(buttons, sender)).Text)
+    End Sub
+#End Region
+
+#Region "Chip type and Fosc"
+    ''' <summary>
+    ''' Takes the chip family, then recomputes the oscillator tab, Fosc and every tab from it.
+    ''' </summary>
+    Private Sub CalcAll()
+        MyVar.TypePic = CByte(ComboBoxType.SelectedIndex + 1)
+        LabelFrMax.Text = "Max Frequency " & New Integer() {32, 80, 140}(ComboBoxType.SelectedIndex) & "MHz"
+        CalcOsc()
+        ReadFosc()
+    End Sub
+
+    ''' <summary>
+    ''' Fosc from the checked radio: a preset, the oscillator tab's Fosc, or the typed number in the
+    ''' unit on ButtonVidMainFr. A typed number that isn't one keeps the last good Fosc.
+    ''' </summary>
+    Private Sub ReadFosc()
+        Dim hz As Double
+        If RadioMan.Checked Then
+            If Not ReadNumber(TextBoxFrIN.Text, hz) Then Exit Sub
+            hz *= 1000 ^ (MyVar.VidMainFr - MyVar.Hz)
+        ElseIf RadioInt.Checked Then
+            hz = MyVar.Fosc
+        Else
+            For Each preset As RadioButton In New RadioButton() {Radio80m, Radio100m, Radio120m, Radio135m}
+                If preset.Checked Then hz = Val(preset.Text) * 1000000
+            Next
+        End If
+        If hz < 1 OrElse hz > UInteger.MaxValue Then Exit Sub
+        MyVar.FreqIN = CUInt(hz)
+        If Not RadioMan.Checked Then TextBoxFrIN.Text = InUnit(MyVar.FreqIN, MyVar.VidMainFr, False)
+        LabelFrFP.Text = "Fp=" & (MyVar.FreqIN / 2000000).ToString("0.0000") & "MHz"
+        CalcTimers()
+        CalcTimers32()
+        CalcUART()
+        CalcSPI()
+        CalcPWM()
+    End Sub
+
+    Private Sub ComboBoxType_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ComboBoxType.SelectedIndexChanged
+        If MyVar.Init Then CalcAll()
+    End Sub
+
+    Private Sub Fosc_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles Radio80m.CheckedChanged, Radio100m.CheckedChanged, Radio120m.CheckedChanged, Radio135m.CheckedChanged, RadioInt.CheckedChanged, RadioMan.CheckedChanged
+        If MyVar.Init AndAlso CType(sender, RadioButton).Checked Then ReadFosc()
+    End Sub
+
+    Private Sub TextBoxFrIN_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TextBoxFrIN.TextChanged
+        If MyVar.Init AndAlso RadioMan.Checked Then ReadFosc()
+    End Sub
+
+    Private Sub ButtonVidMainFr_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonVidMainFr.Click
+        NextUnit(MyVar.VidMainFr, ButtonVidMainFr, False)
+        ReadFosc()
+    End Sub
+#End Region
+
+#Region "INT. OSC."
+    ''' <summary>
+    ''' FRC tuned by TUN, then PLLPRE (N1), PLLDIV (M), PLLPOST (N2) and DOZE, with CLKDIV, PLLFBD and
+    ''' OSCTUN as code.
+    ''' </summary>
+    Private Sub CalcOsc()
+        Dim tun As Integer = CInt(NumericUpDownFIN.Value)
+        Dim nominal As Single = If(MyVar.TypePic = MyVar.MIPS16, 8000000, 7370000)
+        Dim tunStep As Single = If(MyVar.TypePic = MyVar.MIPS40, 0.00375!, 0.00047!)
+        MyVar.Fin = nominal * (1 + tun * tunStep)
+        MyVar.ValuePRE = CByte(NumericUpDownPRE.Value)
+        MyVar.Fref = MyVar.Fin / MyVar.ValuePRE
+        MyVar.ValueDIV = CUShort(TrackBarDIV.Value)
+        MyVar.Fvco = MyVar.Fref * MyVar.ValueDIV
+        MyVar.ValuePOST = CByte(2 << ComboBoxPOST.SelectedIndex)
+        MyVar.Fosc = MyVar.Fvco / MyVar.ValuePOST
+        MyVar.Fp = MyVar.Fosc / 2
+        MyVar.DOZE = CByte(ComboBoxDOZE.SelectedIndex)
+        MyVar.ValueDOZE = CByte(1 << MyVar.DOZE)
+        MyVar.DOZEN = If(MyVar.DOZE > 0, 1, 0)
+        MyVar.Fcy = MyVar.Fp / MyVar.ValueDOZE
+        Dim pllPost As Integer = New Integer() {0, 1, 3}(ComboBoxPOST.SelectedIndex)
+        MyVar.CLKDIV = CUShort(CInt(MyVar.DOZE) << 12 Or CInt(MyVar.DOZEN) << 11 Or pllPost << 6 Or (MyVar.ValuePRE - 2))
+        MyVar.OSCTUN = CUShort(tun And &H3F)
+
+        LabelMaxFref.Text = "(0.8-8MHz)"
+        LabelMaxFvco.Text = If(MyVar.TypePic = MyVar.MIPS40, "(100-200MHz)", "(120-340MHz)")
+        LabelPllDiv.Text = MyVar.ValueDIV.ToString()
+        LabelFIN.Text = (MyVar.Fin / 1000000).ToString("0.0000") & " MHz"
+        LabelFREF.Text = (MyVar.Fref / 1000000).ToString("0.0000") & " MHz"
+        LabelFVCO.Text = (MyVar.Fvco / 1000000).ToString("0.0000") & " MHz"
+        LabelFOSC.Text = (MyVar.Fosc / 1000000).ToString("0.000000") & " MHz"
+        LabelFP.Text = (MyVar.Fp / 1000000).ToString("0.0000") & " MHz"
+        LabelFCY.Text = (MyVar.Fcy / 1000000).ToString("0.0000") & " MHz"
+        TextBoxOscilator.Text = Comment("Fosc = " & LabelFOSC.Text) & Comment("Fcy = " & LabelFCY.Text) &
+            RegLine("CLKDIV", MyVar.CLKDIV) & RegLine("PLLFBD", MyVar.ValueDIV - 2) & RegLine("OSCTUN", MyVar.OSCTUN)
+    End Sub
+
+    Private Sub ResetOsc()
+        NumericUpDownFIN.Value = 0
+        NumericUpDownPRE.Value = 2
+        TrackBarDIV.Value = 76
+        ComboBoxPOST.SelectedIndex = 0
+        ComboBoxDOZE.SelectedIndex = 0
+    End Sub
+
+    Private Sub Osc_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles NumericUpDownFIN.ValueChanged, NumericUpDownPRE.ValueChanged, TrackBarDIV.ValueChanged, ComboBoxPOST.SelectedIndexChanged, ComboBoxDOZE.SelectedIndexChanged
+        If Not MyVar.Init Then Exit Sub
+        CalcOsc()
+        If RadioInt.Checked Then ReadFosc()
+    End Sub
+
+    Private Sub ButtonDiv_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonDivMIN.Click, ButtonDivPL.Click
+        MoveTrack(TrackBarDIV, sender)
+    End Sub
+
+    Private Sub ButtonResetOsc_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonResetOsc.Click
+        ResetOsc()
+    End Sub
+#End Region
+
+#Region "TIMERS 16bit"
+    ''' <summary>
+    ''' Timer n counts 0..PR at clock / prescaler, so it repeats every (PR + 1) / FreqTimers.
+    ''' </summary>
+    Private Sub CalcTimers()
+        Dim n As Integer = CheckedNr(RadioButtonT1, RadioButtonT2, RadioButtonT3, RadioButtonT4, RadioButtonT5, RadioButtonT6, RadioButtonT7, RadioButtonT8, RadioButtonT9)
+        Dim external As Boolean = ComboBoxSource.SelectedIndex = 1
+        Dim code As Integer = 3 - ComboBoxPrescaler.SelectedIndex
+        If external Then ReadNumber(TextBoxFrT16IN.Text, ExtFreqT16) Else TextBoxFrT16IN.Text = (MyVar.FreqIN / 2).ToString()
+        MyVar.TimerNomer = CByte(n)
+        MyVar.Prescaler = CUShort(Val(Mid(ComboBoxPrescaler.Text, 3)))
+        MyVar.FreqTimers = If(external, ExtFreqT16, MyVar.FreqIN / 2) / MyVar.Prescaler
+        MyVar.PRValue = CUShort(TrackBarPR.Value)
+        MyVar.CurFreq = MyVar.FreqTimers / (MyVar.PRValue + 1)
+        MyVar.CurTimeSec = 1 / MyVar.CurFreq
+        MyVar.MaxFreq = MyVar.FreqTimers / 2
+        MyVar.MinFreq = MyVar.FreqTimers / 65536
+        MyVar.MinTimeSec = 1 / MyVar.MaxFreq
+        MyVar.MaxTimeSec = 1 / MyVar.MinFreq
+
+        LabelCurPR.Text = "PR" & n & "=" & MyVar.PRValue.ToString("00000")
+        TextBoxMaxFr.Text = InUnit(MyVar.MaxFreq, MyVar.VidF, False)
+        TextBoxCurFr.Text = InUnit(MyVar.CurFreq, MyVar.VidF, False)
+        TextBoxMinFR.Text = InUnit(MyVar.MinFreq, MyVar.VidF, False)
+        TextBoxMinT.Text = InUnit(MyVar.MinTimeSec, MyVar.VidT, True)
+        TextBoxCurT.Text = InUnit(MyVar.CurTimeSec, MyVar.VidT, True)
+        TextBoxMaxT.Text = InUnit(MyVar.MaxTimeSec, MyVar.VidT, True)
+        Dim con As Integer = &H8000 Or code << 4
+        If external Then con = con Or 2 Or If(n = 1, 4, 0)
+        TextBoxOut.Text = Comment("Frequency = " & TextBoxCurFr.Text & " " & ButtonVidFr.Text) & Comment("Time = " & TextBoxCurT.Text & " " & ButtonVidT.Text) &
+            RegLine("T" & n & "CON", con) & RegLine("PR" & n, MyVar.PRValue, False)
+    End Sub
+
+    Private Sub Timers_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles RadioButtonT1.CheckedChanged, RadioButtonT2.CheckedChanged, RadioButtonT3.CheckedChanged, RadioButtonT4.CheckedChanged, RadioButtonT5.CheckedChanged,
+        RadioButtonT6.CheckedChanged, RadioButtonT7.CheckedChanged, RadioButtonT8.CheckedChanged, RadioButtonT9.CheckedChanged,
+        ComboBoxSource.SelectedIndexChanged, ComboBoxPrescaler.SelectedIndexChanged, TrackBarPR.ValueChanged, TextBoxFrT16IN.TextChanged
+        If MyVar.Init Then CalcTimers()
+    End Sub
+
+    Private Sub ButtonPR_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonMi1.Click, ButtonMi10.Click, ButtonMi100.Click, ButtonPl1.Click, ButtonPl10.Click, ButtonPl100.Click
+        MoveTrack(TrackBarPR, sender)
+    End Sub
+
+    Private Sub ButtonVidFr_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonVidFr.Click
+        NextUnit(MyVar.VidF, ButtonVidFr, False)
+        CalcTimers()
+    End Sub
+
+    Private Sub ButtonVidT_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonVidT.Click
+        NextUnit(MyVar.VidT, ButtonVidT, True)
+        CalcTimers()
+    End Sub
+#End Region
+
+#Region "TIMERS 32bit"
+    ''' <summary>
+    ''' Timers x/y count as one 32-bit timer, PRy:PRx, at the clock and prescaler of master x.
+    ''' </summary>
+    Private Sub CalcTimers32()
+        Dim x As Integer = 2 * CheckedNr(RadioButtonT23, RadioButtonT45, RadioButtonT67, RadioButtonT89)
+        Dim external As Boolean = ComboBoxSourceX.SelectedIndex = 1
+        Dim code As Integer = 3 - ComboBoxPrescalerX.SelectedIndex
+        If external Then ReadNumber(TextBoxFrT32IN.Text, ExtFreqT32) Else TextBoxFrT32IN.Text = (MyVar.FreqIN / 2).ToString()
+        MyVar.TimerNomerXY = CByte(x)
+        MyVar.PrescalerX = CUInt(Val(Mid(ComboBoxPrescalerX.Text, 3)))
+        MyVar.FreqTimersX = If(external, ExtFreqT32, MyVar.FreqIN / 2) / MyVar.PrescalerX
+        MyVar.PRValueX = CUInt(TrackBarPRX.Value)
+        MyVar.PRValueY = CUInt(TrackBarPRY.Value)
+        MyVar.PRValueXY = CULng(MyVar.PRValueY) * 65536 + MyVar.PRValueX
+        MyVar.CurFreqX = MyVar.FreqTimersX / (MyVar.PRValueXY + 1)
+        MyVar.CurTimeSecX = 1 / MyVar.CurFreqX
+        MyVar.MaxFreqXY = MyVar.FreqTimersX / 2
+        MyVar.MinFreqXY = MyVar.FreqTimersX / 4294967296.0
+        MyVar.MinTimeSecXY = 1 / MyVar.MaxFreqXY
+        MyVar.MaxTimeSecXY = 1 / MyVar.MinFreqXY
+
+        LabelCurPRX.Text = "PR" & x & "=" & MyVar.PRValueX.ToString("00000")
+        LabelCurPRY.Text = "PR" & x + 1 & "=" & MyVar.PRValueY.ToString("00000")
+        TextBoxMaxFrXY.Text = InUnit(MyVar.MaxFreqXY, MyVar.VidFXY, False)
+        TextBoxCurFrXY.Text = InUnit(MyVar.CurFreqX, MyVar.VidFXY, False)
+        TextBoxMinFrXY.Text = InUnit(MyVar.MinFreqXY, MyVar.VidFXY, False)
+        TextBoxMinTXY.Text = InUnit(MyVar.MinTimeSecXY, MyVar.VidTXY, True)
+        TextBoxCurTXY.Text = InUnit(MyVar.CurTimeSecX, MyVar.VidTXY, True)
+        TextBoxMaxTXY.Text = InUnit(MyVar.MaxTimeSecXY, MyVar.VidTXY, True)
+        Dim con As Integer = &H8000 Or code << 4 Or 8 Or If(external, 2, 0)
+        TextBoxOutXY.Text = Comment("Frequency = " & TextBoxCurFrXY.Text & " " & ButtonVidFrXY.Text) & Comment("Time = " & TextBoxCurTXY.Text & " " & ButtonVidTXY.Text) &
+            RegLine("T" & x & "CON", con) & RegLine("PR" & x, MyVar.PRValueX, False) & RegLine("PR" & x + 1, MyVar.PRValueY, False)
+    End Sub
+
+    Private Sub Timers32_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles RadioButtonT23.CheckedChanged, RadioButtonT45.CheckedChanged, RadioButtonT67.CheckedChanged, RadioButtonT89.CheckedChanged,
+        ComboBoxSourceX.SelectedIndexChanged, ComboBoxPrescalerX.SelectedIndexChanged, TrackBarPRX.ValueChanged, TrackBarPRY.ValueChanged, TextBoxFrT32IN.TextChanged
+        If MyVar.Init Then CalcTimers32()
+    End Sub
+
+    Private Sub ButtonPRX_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonMi1X.Click, ButtonMi10X.Click, ButtonMi100X.Click, ButtonPl1X.Click, ButtonPl10X.Click, ButtonPl100X.Click
+        MoveTrack(TrackBarPRX, sender)
+    End Sub
+
+    Private Sub ButtonPRY_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonMi1Y.Click, ButtonMi10Y.Click, ButtonMi100Y.Click, ButtonPl1Y.Click, ButtonPl10Y.Click, ButtonPl100Y.Click
+        MoveTrack(TrackBarPRY, sender)
+    End Sub
+
+    Private Sub ButtonVidFrXY_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonVidFrXY.Click
+        NextUnit(MyVar.VidFXY, ButtonVidFrXY, False)
+        CalcTimers32()
+    End Sub
+
+    Private Sub ButtonVidTXY_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonVidTXY.Click
+        NextUnit(MyVar.VidTXY, ButtonVidTXY, True)
+        CalcTimers32()
+    End Sub
+#End Region
+
+#Region "UART"
+    ''' <summary>
+    ''' One BRGH row from Fp: UxBRG = round(Fp / (divisor * rate)) - 1, the real rate and its error.
+    ''' Returns False, and says so, when UxBRG falls outside 0..65535.
+    ''' </summary>
+    Private Function BaudRow(ByVal divisor As Integer, ByRef brg As UInteger, ByRef real As Integer, ByRef err As Double, ByVal labelBRG As Label, ByVal labelBaud As Label, ByVal labelErr As Label) As Boolean
+        Dim value As Double = Math.Round(MyVar.FreqIN / 2 / (divisor * CDbl(MyVar.BaudIN))) - 1
+        labelBRG.Text = "UxBRG= " & value
+        If value < 0 OrElse value > 65535 Then
+            labelBaud.Text = "BAUD= out of range"
+            labelErr.Text = "Err= ---"
+            Return False
+        End If
+        brg = CUInt(value)
+        Dim exact As Double = MyVar.FreqIN / 2 / (divisor * (brg + 1.0))
+        real = CInt(exact)
+        err = (exact - MyVar.BaudIN) / MyVar.BaudIN * 100
+        labelBaud.Text = "BAUD= " & real
+        labelErr.Text = "Err= " & err.ToString("0.00") & "%"
+        Return True
+    End Function
+
+    Private Sub CalcUART()
+        Dim rate As Double
+        If ReadNumber(TextBoxBaudIn.Text, rate) AndAlso rate >= 1 AndAlso rate <= UInteger.MaxValue Then MyVar.BaudIN = CUInt(rate)
+        If MyVar.BaudIN = 0 Then Exit Sub
+        Dim x As Integer = CheckedNr(RadioButtonUa1, RadioButtonUa2, RadioButtonUa3, RadioButtonUa4)
+        MyVar.UARTNr = CByte(x)
+        Dim ok0 As Boolean = BaudRow(16, MyVar.BRG0, MyVar.BaudROZR0, MyVar.BaudErr0, LabelBRG0, LabelBaurR0, LabelBaudErr0)
+        Dim ok1 As Boolean = BaudRow(4, MyVar.BRG1, MyVar.BaudROZR1, MyVar.BaudErr1, LabelBRG1, LabelBaurR1, LabelBaudErr1)
+        MyVar.BRGH = If(RadioButtonBRGH1.Checked, 1, 0)
+        MyVar.STSEL = If(RadioButtonStop2.Checked, 1, 0)
+        MyVar.URXINV = If(RadioButtonRxL.Checked, 1, 0)
+        MyVar.UTXINV = If(RadioButtonTxL.Checked, 1, 0)
+        MyVar.PDSEL = CByte(ComboBoxUMode.SelectedIndex)
+
+        Dim mode As Integer = &H8000 Or CInt(MyVar.URXINV) << 4 Or CInt(MyVar.BRGH) << 3 Or CInt(MyVar.PDSEL) << 1 Or MyVar.STSEL
+        Dim sta As Integer = CInt(MyVar.UTXINV) << 14 Or &H400
+        Dim reached As Boolean = If(MyVar.BRGH = 1, ok1, ok0)
+        Dim text As String
+        If reached Then
+            text = Comment("BAUD " & MyVar.BaudIN & " -> " & If(MyVar.BRGH = 1, MyVar.BaudROZR1, MyVar.BaudROZR0) & ", Err= " & If(MyVar.BRGH = 1, MyVar.BaudErr1, MyVar.BaudErr0).ToString("0.00") & "%")
+        Else
+            text = Comment("BAUD " & MyVar.BaudIN & " can't be reached with BRGH=" & MyVar.BRGH)
+        End If
+        text &= RegLine("U" & x & "MODE", mode) & RegLine("U" & x & "STA", sta)
+        If reached Then text &= RegLine("U" & x & "BRG", CInt(If(MyVar.BRGH = 1, MyVar.BRG1, MyVar.BRG0)), False)
+        TextBoxUART.Text = text
+    End Sub
+
+    Private Sub ResetUART()
+        RadioButtonUa1.Checked = True
+        ComboBoxUARTSp.SelectedIndex = ComboBoxUARTSp.Items.IndexOf("115200")
+        RadioButtonBRGH0.Checked = True
+        RadioButtonStop1.Checked = True
+        RadioButtonRxH.Checked = True
+        RadioButtonTxH.Checked = True
+        ComboBoxUMode.SelectedIndex = 0
+    End Sub
+
+    Private Sub UART_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles RadioButtonUa1.CheckedChanged, RadioButtonUa2.CheckedChanged, RadioButtonUa3.CheckedChanged, RadioButtonUa4.CheckedChanged,
+        RadioButtonStop1.CheckedChanged, RadioButtonStop2.CheckedChanged, RadioButtonRxH.CheckedChanged, RadioButtonRxL.CheckedChanged, RadioButtonTxH.CheckedChanged, RadioButtonTxL.CheckedChanged,
+        TextBoxBaudIn.TextChanged, ComboBoxUMode.SelectedIndexChanged
+        If MyVar.Init Then CalcUART()
+    End Sub
+
+    Private Sub RadioButtonBRGH_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioButtonBRGH0.CheckedChanged, RadioButtonBRGH1.CheckedChanged
+        ' The two rows sit in separate group boxes, so checking one unchecks the other here.
+        If CType(sender, RadioButton).Checked Then
+            RadioButtonBRGH0.Checked = sender Is RadioButtonBRGH0
+            RadioButtonBRGH1.Checked = sender Is RadioButtonBRGH1
+            If MyVar.Init Then CalcUART()
+        End If
+    End Sub
+
+    Private Sub ComboBoxUARTSp_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ComboBoxUARTSp.SelectedIndexChanged
+        TextBoxBaudIn.Text = ComboBoxUARTSp.Text.Split(" "c)(0)
+    End Sub
+
+    Private Sub ButtonResetUART_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonResetUART.Click
+        ResetUART()
+    End Sub
+#End Region
+
+#Region "SPI"
+    Private Function SpiRadios() As RadioButton()
+        Return New RadioButton() {RadioSPI1, RadioSPI2, RadioSPI3, RadioSPI4, RadioSPI5, RadioSPI6, RadioSPI7, RadioSPI8, RadioSPI12, RadioSPI16, RadioSPI20, RadioSPI24, RadioSPI28,
+            RadioSPI32, RadioSPI48, RadioSPI64, RadioSPI80, RadioSPI96, RadioSPI112, RadioSPI128, RadioSPI192, RadioSPI256, RadioSPI320, RadioSPI384, RadioSPI448, RadioSPI512}
+    End Function
+
+    ''' <summary>
+    ''' The 26 SPI clocks Fp / divider, each divider a primary (1, 4, 16, 64) times a secondary (1..8)
+    ''' prescaler; the checked one goes into SPIxCON1.
+    ''' </summary>
+    Private Sub CalcSPI()
+        Dim x As Integer = CheckedNr(RadioSpiN1, RadioSpiN2, RadioSpiN3, RadioSpiN4)
+        MyVar.SPINr = CByte(x)
+        MyVar.MODE16 = If(RadioSPI16b.Checked, 1, 0)
+        MyVar.SMP = If(RadioSMP1.Checked, 1, 0)
+        MyVar.CKE = If(RadioCKE1.Checked, 1, 0)
+        MyVar.CKP = If(RadioCKP1.Checked, 1, 0)
+        MyVar.MASTER = If(ComboBoxSPIMode.SelectedIndex = 0, 1, 0)
+        MyVar.SSEN = If(ComboBoxSPISS.SelectedIndex = 1, 1, 0)
+        Dim radios() As RadioButton = SpiRadios()
+        For i As Integer = 0 To radios.Length - 1
+            radios(i).Text = InUnit(MyVar.FreqIN / 2 / SpiDividers(i), MyVar.VidFrSPI, False, "0.###")
+        Next
+        MyVar.SPIPodilnik = CByte(CheckedNr(radios) - 1)
+        Dim divider As Integer = SpiDividers(MyVar.SPIPodilnik)
+        Dim primaries() As Integer = {1, 4, 16, 64}
+        Dim primary As Integer = Array.Find(primaries, Function(p) divider Mod p = 0 AndAlso divider \ p <= 8)
+        MyVar.FrSpiPrint = MyVar.FreqIN / 2 / divider
+
+        Dim con1 As Integer = CInt(MyVar.MODE16) << 10 Or CInt(MyVar.SMP) << 9 Or CInt(MyVar.CKE) << 8 Or CInt(MyVar.SSEN) << 7 Or CInt(MyVar.CKP) << 6 Or CInt(MyVar.MASTER) << 5 Or
+            (8 - divider \ primary) << 2 Or (3 - Array.IndexOf(primaries, primary))
+        TextBoxSPI.Text = Comment("SPI Clock = " & InUnit(MyVar.FrSpiPrint, MyVar.VidFrSPI, False) & " " & ButtonVidFrSPI.Text) &
+            RegLine("SPI" & x & "STAT", &H8000) & RegLine("SPI" & x & "CON1", con1) & RegLine("SPI" & x & "CON2", 0)
+    End Sub
+
+    Private Sub ResetSPI()
+        RadioSpiN1.Checked = True
+        RadioSPI8b.Checked = True
+        RadioSMP0.Checked = True
+        RadioCKE0.Checked = True
+        RadioCKP0.Checked = True
+        ComboBoxSPIMode.SelectedIndex = 0
+        ComboBoxSPISS.SelectedIndex = 0
+        RadioSPI1.Checked = True
+    End Sub
+
+    Private Sub SPI_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles RadioSpiN1.CheckedChanged, RadioSpiN2.CheckedChanged, RadioSpiN3.CheckedChanged, RadioSpiN4.CheckedChanged,
+        RadioSPI8b.CheckedChanged, RadioSPI16b.CheckedChanged, RadioSMP0.CheckedChanged, RadioSMP1.CheckedChanged, RadioCKE0.CheckedChanged, RadioCKE1.CheckedChanged, RadioCKP0.CheckedChanged, RadioCKP1.CheckedChanged,
+        RadioSPI1.CheckedChanged, RadioSPI2.CheckedChanged, RadioSPI3.CheckedChanged, RadioSPI4.CheckedChanged, RadioSPI5.CheckedChanged, RadioSPI6.CheckedChanged, RadioSPI7.CheckedChanged, RadioSPI8.CheckedChanged,
+        RadioSPI12.CheckedChanged, RadioSPI16.CheckedChanged, RadioSPI20.CheckedChanged, RadioSPI24.CheckedChanged, RadioSPI28.CheckedChanged, RadioSPI32.CheckedChanged, RadioSPI48.CheckedChanged, RadioSPI64.CheckedChanged,
+        RadioSPI80.CheckedChanged, RadioSPI96.CheckedChanged, RadioSPI112.CheckedChanged, RadioSPI128.CheckedChanged, RadioSPI192.CheckedChanged, RadioSPI256.CheckedChanged, RadioSPI320.CheckedChanged, RadioSPI384.CheckedChanged,
+        RadioSPI448.CheckedChanged, RadioSPI512.CheckedChanged, ComboBoxSPIMode.SelectedIndexChanged, ComboBoxSPISS.SelectedIndexChanged
+        If MyVar.Init AndAlso CheckedNr(SpiRadios()) > 0 Then CalcSPI()
+    End Sub
+
+    Private Sub ButtonVidFrSPI_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonVidFrSPI.Click
+        NextUnit(MyVar.VidFrSPI, ButtonVidFrSPI, False)
+        CalcSPI()
+    End Sub
+
+    Private Sub ButtonResetSPI_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonResetSPI.Click
+        ResetSPI()
+    End Sub
+#End Region
+
+#Region "OC (PWM)"
+    ''' <summary>
+    ''' PWM on output compare x from timer t: the table for each prescaler, and the checked
+    ''' prescaler's row as code with a 50 % duty cycle.
+    ''' </summary>
+    Private Sub CalcPWM()
+        Dim x As Integer = CheckedNr(RadioPwm1, RadioPwm2, RadioPwm3, RadioPwm4, RadioPwm5, RadioPwm6, RadioPwm7, RadioPwm8, RadioPwm9, RadioPwm10, RadioPwm11, RadioPwm12, RadioPwm13, RadioPwm14, RadioPwm15, RadioPwm16)
+        MyVar.PwmNr = CByte(x)
+        MyVar.PwmTimer = CByte(ComboPwmTimer.SelectedIndex + 2)
+        MyVar.PwmPR = CUInt(TrackBarPwmPR.Value)
+        LabelPwmPR.Text = "PR" & MyVar.PwmTimer & "=" & MyVar.PwmPR.ToString("00000")
+
+        Dim prescalers() As Integer = {1, 8, 64, 256}
+        Dim labels()() As Label = {
+            New Label() {LabelFr1, LabelFr8, LabelFr64, LabelFr256}, New Label() {LabelPer1, LabelPer8, LabelPer64, LabelPer256},
+            New Label() {LabelMin1, LabelMin8, LabelMin64, LabelMin256}, New Label() {LabelMax1, LabelMax8, LabelMax64, LabelMax256}}
+        Dim freqs(3) As Double
+        Dim fp As Double = MyVar.FreqIN / 2
+        Dim hz As String = " " & ButtonVidFrPWM.Text
+        For i As Integer = 0 To 3
+            freqs(i) = fp / (prescalers(i) * (MyVar.PwmPR + 1.0))
+            labels(0)(i).Text = InUnit(freqs(i), MyVar.VidFrePwm, False) & hz
+            labels(1)(i).Text = InUnit(1 / freqs(i), MyVar.VidPerPWM, True) & " " & ButtonVidPerPWM.Text
+            labels(2)(i).Text = InUnit(fp / (prescalers(i) * 65536.0), MyVar.VidFrePwm, False) & hz
+            labels(3)(i).Text = InUnit(fp / (prescalers(i) * 3.0), MyVar.VidFrePwm, False) & hz
+        Next
+        MyVar.PwmFreq1 = freqs(0)
+        MyVar.PwmFreq8 = freqs(1)
+        MyVar.PwmFreq64 = freqs(2)
+        MyVar.PwmFreq256 = freqs(3)
+        MyVar.PwmPre = CByte(CheckedNr(RadioPwmPre1, RadioPwmPre8, RadioPwmPre64, RadioPwmPre256) - 1)
+
+        Dim t As Integer = MyVar.PwmTimer
+        Dim duty As Integer = CInt((MyVar.PwmPR + 1) \ 2)
+        TextBoxPWM.Text = Comment("PWM Frequency = " & labels(0)(MyVar.PwmPre).Text) & Comment("PWM Period = " & labels(1)(MyVar.PwmPre).Text) &
+            RegLine("T" & t & "CON", &H8000 Or CInt(MyVar.PwmPre) << 4) & RegLine("PR" & t, CInt(MyVar.PwmPR), False) &
+            RegLine("OC" & x & "R", duty, False) & RegLine("OC" & x & "RS", duty, False) & RegLine("OC" & x & "CON", 6 Or If(t = 3, 8, 0))
+    End Sub
+
+    Private Sub ResetPWM()
+        RadioPwm1.Checked = True
+        ComboPwmTimer.SelectedIndex = 0
+        TrackBarPwmPR.Value = TrackBarPwmPR.Minimum
+        RadioPwmPre1.Checked = True
+    End Sub
+
+    Private Sub PWM_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles RadioPwm1.CheckedChanged, RadioPwm2.CheckedChanged, RadioPwm3.CheckedChanged, RadioPwm4.CheckedChanged, RadioPwm5.CheckedChanged,
+        RadioPwm6.CheckedChanged, RadioPwm7.CheckedChanged, RadioPwm8.CheckedChanged, RadioPwm9.CheckedChanged, RadioPwm10.CheckedChanged, RadioPwm11.CheckedChanged, RadioPwm12.CheckedChanged, RadioPwm13.CheckedChanged,
+        RadioPwm14.CheckedChanged, RadioPwm15.CheckedChanged, RadioPwm16.CheckedChanged, RadioPwmPre1.CheckedChanged, RadioPwmPre8.CheckedChanged, RadioPwmPre64.CheckedChanged, RadioPwmPre256.CheckedChanged,
+        ComboPwmTimer.SelectedIndexChanged, TrackBarPwmPR.ValueChanged
+        If MyVar.Init Then CalcPWM()
+    End Sub
+
+    Private Sub ButtonPwmPR_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonPwmMI1.Click, ButtonPwmMI10.Click, ButtonPwmMI100.Click, ButtonPwmPL1.Click, ButtonPwmPL10.Click, ButtonPwmPL100.Click
+        MoveTrack(TrackBarPwmPR, sender)
+    End Sub
+
+    Private Sub ButtonVidFrPWM_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonVidFrPWM.Click
+        NextUnit(MyVar.VidFrePwm, ButtonVidFrPWM, False)
+        CalcPWM()
+    End Sub
+
+    Private Sub ButtonVidPerPWM_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonVidPerPWM.Click
+        NextUnit(MyVar.VidPerPWM, ButtonVidPerPWM, True)
+        CalcPWM()
+    End Sub
+
+    Private Sub ButtonResetPWM_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonResetPWM.Click
+        ResetPWM()
+    End Sub
+#End Region
+
 End Class
