@@ -1433,7 +1433,8 @@ Partial Public Class FormMain
 
     Private Sub ResetUART()
         RadioButtonUa1.Checked = True
-        ComboBoxUARTSp.SelectedIndex = ComboBoxUARTSp.Items.IndexOf("115200")
+        ComboBoxUARTSp.SelectedItem = "115200"
+        TextBoxBaudIn.Text = "115200"
         RadioButtonBRGH0.Checked = True
         RadioButtonStop1.Checked = True
         RadioButtonRxH.Checked = True
