@@ -1182,6 +1182,10 @@ Partial Public Class FormMain
         MyVar.FreqIN = CUInt(hz)
         If Not RadioMan.Checked Then TextBoxFrIN.Text = InUnit(MyVar.FreqIN, MyVar.VidMainFr, False)
         LabelFrFP.Text = "Fp=" & (MyVar.FreqIN / 2000000).ToString("0.0000") & "MHz"
+        CalcTabs()
+    End Sub
+
+    Private Sub CalcTabs()
         CalcTimers()
         CalcTimers32()
         CalcUART()
@@ -1199,6 +1203,20 @@ Partial Public Class FormMain
 
     Private Sub TextBoxFrIN_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TextBoxFrIN.TextChanged
         If MyVar.Init AndAlso RadioMan.Checked Then ReadFosc()
+    End Sub
+
+    ''' <summary>
+    ''' Each tab's unit button steps its own unit; the tabs are then written again in the units in force.
+    ''' </summary>
+    Private Sub ButtonUnit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonVidFr.Click, ButtonVidT.Click, ButtonVidFrXY.Click, ButtonVidTXY.Click, ButtonVidFrSPI.Click, ButtonVidFrPWM.Click, ButtonVidPerPWM.Click
+        If sender Is ButtonVidFr Then NextUnit(MyVar.VidF, ButtonVidFr, False)
+        If sender Is ButtonVidT Then NextUnit(MyVar.VidT, ButtonVidT, True)
+        If sender Is ButtonVidFrXY Then NextUnit(MyVar.VidFXY, ButtonVidFrXY, False)
+        If sender Is ButtonVidTXY Then NextUnit(MyVar.VidTXY, ButtonVidTXY, True)
+        If sender Is ButtonVidFrSPI Then NextUnit(MyVar.VidFrSPI, ButtonVidFrSPI, False)
+        If sender Is ButtonVidFrPWM Then NextUnit(MyVar.VidFrePwm, ButtonVidFrPWM, False)
+        If sender Is ButtonVidPerPWM Then NextUnit(MyVar.VidPerPWM, ButtonVidPerPWM, True)
+        CalcTabs()
     End Sub
 
     Private Sub ButtonVidMainFr_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonVidMainFr.Click
@@ -1310,16 +1328,6 @@ Partial Public Class FormMain
     Private Sub ButtonPR_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonMi1.Click, ButtonMi10.Click, ButtonMi100.Click, ButtonPl1.Click, ButtonPl10.Click, ButtonPl100.Click
         MoveTrack(TrackBarPR, sender)
     End Sub
-
-    Private Sub ButtonVidFr_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonVidFr.Click
-        NextUnit(MyVar.VidF, ButtonVidFr, False)
-        CalcTimers()
-    End Sub
-
-    Private Sub ButtonVidT_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonVidT.Click
-        NextUnit(MyVar.VidT, ButtonVidT, True)
-        CalcTimers()
-    End Sub
 #End Region
 
 #Region "TIMERS 32bit"
@@ -1368,16 +1376,6 @@ Partial Public Class FormMain
 
     Private Sub ButtonPRY_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonMi1Y.Click, ButtonMi10Y.Click, ButtonMi100Y.Click, ButtonPl1Y.Click, ButtonPl10Y.Click, ButtonPl100Y.Click
         MoveTrack(TrackBarPRY, sender)
-    End Sub
-
-    Private Sub ButtonVidFrXY_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonVidFrXY.Click
-        NextUnit(MyVar.VidFXY, ButtonVidFrXY, False)
-        CalcTimers32()
-    End Sub
-
-    Private Sub ButtonVidTXY_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonVidTXY.Click
-        NextUnit(MyVar.VidTXY, ButtonVidTXY, True)
-        CalcTimers32()
     End Sub
 #End Region
 
@@ -1521,11 +1519,6 @@ Partial Public Class FormMain
         If MyVar.Init AndAlso CheckedNr(SpiRadios()) > 0 Then CalcSPI()
     End Sub
 
-    Private Sub ButtonVidFrSPI_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonVidFrSPI.Click
-        NextUnit(MyVar.VidFrSPI, ButtonVidFrSPI, False)
-        CalcSPI()
-    End Sub
-
     Private Sub ButtonResetSPI_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonResetSPI.Click
         ResetSPI()
     End Sub
@@ -1586,16 +1579,6 @@ Partial Public Class FormMain
 
     Private Sub ButtonPwmPR_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonPwmMI1.Click, ButtonPwmMI10.Click, ButtonPwmMI100.Click, ButtonPwmPL1.Click, ButtonPwmPL10.Click, ButtonPwmPL100.Click
         MoveTrack(TrackBarPwmPR, sender)
-    End Sub
-
-    Private Sub ButtonVidFrPWM_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonVidFrPWM.Click
-        NextUnit(MyVar.VidFrePwm, ButtonVidFrPWM, False)
-        CalcPWM()
-    End Sub
-
-    Private Sub ButtonVidPerPWM_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonVidPerPWM.Click
-        NextUnit(MyVar.VidPerPWM, ButtonVidPerPWM, True)
-        CalcPWM()
     End Sub
 
     Private Sub ButtonResetPWM_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonResetPWM.Click
