@@ -1072,7 +1072,7 @@ Partial Public Class FormMain
     End Function
 
     ''' <summary>
-    ''' Steps a unit button to its next unit, Hz, kHz, MHz or S, mS, uS, nS, and round again.
+    ''' Steps a unit button to its next unit, Hz, kHz, MHz or S, mS, uS, nS, and from the last back to the first.
     ''' </summary>
     Private Sub NextUnit(ByRef unit As Byte, ByVal button As Button, ByVal isTime As Boolean)
         Dim names() As String = If(isTime, TimeNames, FreqNames)
@@ -1404,7 +1404,6 @@ Partial Public Class FormMain
     Private Sub CalcUART()
         Dim rate As Double
         If ReadNumber(TextBoxBaudIn.Text, rate) AndAlso rate >= 1 AndAlso rate <= UInteger.MaxValue Then MyVar.BaudIN = CUInt(rate)
-        If MyVar.BaudIN = 0 Then Exit Sub
         Dim x As Integer = CheckedNr(RadioButtonUa1, RadioButtonUa2, RadioButtonUa3, RadioButtonUa4)
         MyVar.UARTNr = CByte(x)
         Dim ok0 As Boolean = BaudRow(16, MyVar.BRG0, MyVar.BaudROZR0, MyVar.BaudErr0, LabelBRG0, LabelBaurR0, LabelBaudErr0)
@@ -1516,7 +1515,7 @@ Partial Public Class FormMain
         RadioSPI12.CheckedChanged, RadioSPI16.CheckedChanged, RadioSPI20.CheckedChanged, RadioSPI24.CheckedChanged, RadioSPI28.CheckedChanged, RadioSPI32.CheckedChanged, RadioSPI48.CheckedChanged, RadioSPI64.CheckedChanged,
         RadioSPI80.CheckedChanged, RadioSPI96.CheckedChanged, RadioSPI112.CheckedChanged, RadioSPI128.CheckedChanged, RadioSPI192.CheckedChanged, RadioSPI256.CheckedChanged, RadioSPI320.CheckedChanged, RadioSPI384.CheckedChanged,
         RadioSPI448.CheckedChanged, RadioSPI512.CheckedChanged, ComboBoxSPIMode.SelectedIndexChanged, ComboBoxSPISS.SelectedIndexChanged
-        If MyVar.Init AndAlso CheckedNr(SpiRadios()) > 0 Then CalcSPI()
+        If MyVar.Init Then CalcSPI()
     End Sub
 
     Private Sub ButtonResetSPI_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonResetSPI.Click
