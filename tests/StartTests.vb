@@ -79,5 +79,7 @@ Public Class StartTests
 
         main.ToolStripStatusLabel6.PerformClick()
         Assert.True(main.IsDisposed)
+        Forms.FormMain.Show()
+        Assert.Equal("Fp=70.0000MHz", Forms.FormMain.LabelFrFP.Text)
     End Sub
 End Class
