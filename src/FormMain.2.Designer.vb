@@ -40,6 +40,7 @@ Partial Class FormMain
         '
         'ComboBoxUMode
         '
+        Me.ComboBoxUMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxUMode.FormattingEnabled = True
         Me.ComboBoxUMode.Location = New System.Drawing.Point(12, 26)
         Me.ComboBoxUMode.Name = "ComboBoxUMode"
@@ -158,6 +159,7 @@ Partial Class FormMain
         '
         'ComboBoxSPISS
         '
+        Me.ComboBoxSPISS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxSPISS.FormattingEnabled = True
         Me.ComboBoxSPISS.Location = New System.Drawing.Point(24, 18)
         Me.ComboBoxSPISS.Name = "ComboBoxSPISS"
@@ -330,6 +332,7 @@ Partial Class FormMain
         '
         'ComboBoxSPIMode
         '
+        Me.ComboBoxSPIMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxSPIMode.FormattingEnabled = True
         Me.ComboBoxSPIMode.Location = New System.Drawing.Point(12, 18)
         Me.ComboBoxSPIMode.Name = "ComboBoxSPIMode"

@@ -167,6 +167,7 @@ Partial Public Class FormMain
         '
         'ComboBoxPrescaler
         '
+        Me.ComboBoxPrescaler.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxPrescaler.FormattingEnabled = True
         Me.ComboBoxPrescaler.Items.AddRange(New Object() {"1:256", "1:64", "1:8", "1:1"})
         Me.ComboBoxPrescaler.Location = New System.Drawing.Point(17, 18)
@@ -207,6 +208,7 @@ Partial Public Class FormMain
         '
         'ComboBoxSource
         '
+        Me.ComboBoxSource.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxSource.FormattingEnabled = True
         Me.ComboBoxSource.Location = New System.Drawing.Point(12, 18)
         Me.ComboBoxSource.Name = "ComboBoxSource"
@@ -688,6 +690,7 @@ Partial Public Class FormMain
         '
         'ComboBoxPrescalerX
         '
+        Me.ComboBoxPrescalerX.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxPrescalerX.FormattingEnabled = True
         Me.ComboBoxPrescalerX.Items.AddRange(New Object() {"1:256", "1:64", "1:8", "1:1"})
         Me.ComboBoxPrescalerX.Location = New System.Drawing.Point(46, 19)
@@ -710,6 +713,7 @@ Partial Public Class FormMain
         '
         'ComboBoxSourceX
         '
+        Me.ComboBoxSourceX.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxSourceX.FormattingEnabled = True
         Me.ComboBoxSourceX.Location = New System.Drawing.Point(21, 19)
         Me.ComboBoxSourceX.Name = "ComboBoxSourceX"

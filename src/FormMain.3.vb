@@ -129,6 +129,7 @@ Partial Public Class FormMain
         '
         'ComboPwmTimer
         '
+        Me.ComboPwmTimer.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboPwmTimer.FormattingEnabled = True
         Me.ComboPwmTimer.Location = New System.Drawing.Point(12, 18)
         Me.ComboPwmTimer.Name = "ComboPwmTimer"
@@ -397,6 +398,7 @@ Partial Public Class FormMain
         '
         'ComboBoxType
         '
+        Me.ComboBoxType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxType.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.ComboBoxType.FormattingEnabled = True
         Me.ComboBoxType.Location = New System.Drawing.Point(326, 35)

@@ -576,6 +576,7 @@ Partial Public Class FormMain
         '
         'ComboBoxDOZE
         '
+        Me.ComboBoxDOZE.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxDOZE.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.ComboBoxDOZE.FormattingEnabled = True
         Me.ComboBoxDOZE.Location = New System.Drawing.Point(639, 25)
@@ -769,6 +770,7 @@ Partial Public Class FormMain
         '
         'ComboBoxPOST
         '
+        Me.ComboBoxPOST.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxPOST.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.ComboBoxPOST.FormattingEnabled = True
         Me.ComboBoxPOST.Location = New System.Drawing.Point(554, 76)

@@ -10,6 +10,10 @@ Public Class FoscTests
             main.ComboBoxType.SelectedIndex = i
             Assert.Equal(maxima(i), main.LabelFrMax.Text)
         Next
+        TypeInto(main.ComboBoxType, "33F")
+        AnswerWelcome(Function(w) {w.RadioENG})
+        Click(main.LabelLang)
+        Assert.Equal(maxima(2), main.LabelFrMax.Text)
         Dim presets() As RadioButton = {main.Radio80m, main.Radio100m, main.Radio120m, main.Radio135m}
         Dim fps() As String = {"Fp=40.0000MHz", "Fp=50.0000MHz", "Fp=60.0000MHz", "Fp=70.0000MHz"}
         For i As Integer = 0 To 3

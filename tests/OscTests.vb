@@ -66,6 +66,11 @@ Public Class OscTests
         Assert.Contains("PLLFBD = &b0000000000000000", main.TextBoxOscilator.Text)
         Assert.Equal("0.3071 MHz", main.LabelFP.Text)
         Assert.Equal("0.0024 MHz", main.LabelFCY.Text)
+
+        TypeInto(main.ComboBoxPOST, "16")
+        TypeInto(main.ComboBoxDOZE, "3")
+        main.ButtonDivPL.PerformClick()
+        Assert.Contains("CLKDIV = &b0111100011000001", main.TextBoxOscilator.Text)
     End Sub
 
     <Fact>

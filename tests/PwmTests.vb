@@ -67,6 +67,9 @@ Public Class PwmTests
         Assert.Contains("T2CON = &b1000000000110000", main.TextBoxPWM.Text)
         main.RadioPwm16.Checked = True
         Assert.Contains("OC16RS = 50", main.TextBoxPWM.Text)
+        TypeInto(main.ComboPwmTimer, "1")
+        main.ButtonPwmPL1.PerformClick()
+        Assert.Contains("T2CON = &b1000000000110000", main.TextBoxPWM.Text)
     End Sub
 
     <Fact>

@@ -40,6 +40,10 @@ Public Class SpiTests
         Assert.Contains("SPI3CON1 = &b0000011111100111", main.TextBoxSPI.Text)
         main.ComboBoxSPIMode.SelectedItem = "Slave"
         Assert.Contains("SPI3CON1 = &b0000011111000111", main.TextBoxSPI.Text)
+        TypeInto(main.ComboBoxSPIMode, "M")
+        TypeInto(main.ComboBoxSPISS, "Off")
+        main.RadioSMP0.Checked = True
+        Assert.Contains("SPI3CON1 = &b0000010111100111", main.TextBoxSPI.Text)
     End Sub
 
     <Fact>

@@ -44,6 +44,9 @@ Public Class Timers32Tests
         main.TextBoxFrT32IN.Text = "1000000"
         Assert.Equal("1", main.TextBoxCurFrXY.Text)
         Assert.Contains("T4CON = &b1000000000011010", main.TextBoxOutXY.Text)
+        TypeInto(main.ComboBoxPrescalerX, "2")
+        main.ButtonMi1X.PerformClick()
+        Assert.Contains("T4CON = &b1000000000011010", main.TextBoxOutXY.Text)
     End Sub
 
     <Fact>

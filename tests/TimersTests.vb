@@ -46,6 +46,10 @@ Public Class TimersTests
         Assert.Contains("T9CON = &b1000000000010000", main.TextBoxOut.Text)
         main.ComboBoxPrescaler.SelectedItem = "1:1"
         Assert.Contains("T9CON = &b1000000000000000", main.TextBoxOut.Text)
+        TypeInto(main.ComboBoxPrescaler, "2")
+        main.ButtonPl1.PerformClick()
+        Assert.Contains("T9CON = &b1000000000000000", main.TextBoxOut.Text)
+        Assert.Equal("686275", main.TextBoxCurFr.Text)
     End Sub
 
     <Fact>

@@ -75,6 +75,9 @@ Public Class UartTests
         main.RadioButtonTxL.Checked = True
         Assert.Contains("U1MODE = &b1000000000010111", main.TextBoxUART.Text)
         Assert.Contains("U1STA = &b0100010000000000", main.TextBoxUART.Text)
+        TypeInto(main.ComboBoxUMode, "7-Bit")
+        main.RadioButtonStop1.Checked = True
+        Assert.Contains("U1MODE = &b1000000000010110", main.TextBoxUART.Text)
     End Sub
 
     <Fact>

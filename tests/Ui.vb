@@ -24,6 +24,18 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
+    ''' Types into a combo box as the keyboard does: each character goes as WM_CHAR to the combo's
+    ''' edit box, or to the combo itself when it has none.
+    ''' </summary>
+    Sub TypeInto(ByVal combo As ComboBox, ByVal text As String)
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim target As Control = If(CType(GetType(ComboBox).GetField("textbox_ctrl", flags).GetValue(combo), Control), combo)
+        For Each key As Char In text
+            GetType(Control).GetMethod("WndProc", flags).Invoke(target, New Object() {Message.Create(target.Handle, &H102, New IntPtr(AscW(key)), IntPtr.Zero)})
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Answers the next welcome dialog: checks the radios that pick gives and presses OK.
     ''' </summary>
     Sub AnswerWelcome(ByVal pick As Func(Of WelcomeForm, RadioButton()))
