@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 3: chip type and the clock Fosc that every tab computes from.
+''' Chip type and the clock Fosc that every tab computes from.
 ''' </summary>
 Public Class FoscTests
     <Fact>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 4: the INT. OSC. tab, FRC tuning, PLL and DOZE with CLKDIV, PLLFBD and OSCTUN as code.
+''' The INT. OSC. tab, FRC tuning, PLL and DOZE with CLKDIV, PLLFBD and OSCTUN as code.
 ''' </summary>
 Public Class OscTests
     Private Shared Function SetOsc(ByVal tun As Integer, ByVal n1 As Integer, ByVal m As Integer, ByVal post As Integer, ByVal doze As Integer) As FormMain

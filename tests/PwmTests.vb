@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 9: the OC (PWM) tab, PWM frequency and period for each prescaler with the timer and OCx
+''' The OC (PWM) tab, PWM frequency and period for each prescaler with the timer and OCx
 ''' registers as code.
 ''' </summary>
 Public Class PwmTests

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 8: the SPI tab, the 26 SPI clocks from Fp with SPIxSTAT, SPIxCON1 and SPIxCON2 as code.
+''' The SPI tab, the 26 SPI clocks from Fp with SPIxSTAT, SPIxCON1 and SPIxCON2 as code.
 ''' </summary>
 Public Class SpiTests
     Private Shared Function ShowSpi() As FormMain

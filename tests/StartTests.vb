@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 2: the start, the welcome dialog's choice of language and compiler, and the status bar.
+''' The start, the welcome dialog's choice of language and compiler, and the status bar.
 ''' </summary>
 Public Class StartTests
     <Fact>

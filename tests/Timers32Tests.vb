@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 6: the TIMERS 32bit tab, timer pairs counting as one 32-bit timer.
+''' The TIMERS 32bit tab, timer pairs counting as one 32-bit timer.
 ''' </summary>
 Public Class Timers32Tests
     Private Shared Function SetPair(ByVal radio As Func(Of FormMain, RadioButton), ByVal source As Integer, ByVal prescaler As String, ByVal prY As Integer, ByVal prX As Integer) As FormMain

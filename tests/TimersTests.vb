@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 5: the TIMERS 16bit tab, period and frequency of Timer1..Timer9 with TxCON and PRx as code.
+''' The TIMERS 16bit tab, period and frequency of Timer1..Timer9 with TxCON and PRx as code.
 ''' </summary>
 Public Class TimersTests
     Private Shared Function SetTimer(ByVal radio As Func(Of FormMain, RadioButton), ByVal source As Integer, ByVal prescaler As String, ByVal pr As Integer) As FormMain

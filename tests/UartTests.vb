@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 7: the UART tab, UxBRG, real baud rate and error for both BRGH rows, with UxMODE, UxSTA
+''' The UART tab, UxBRG, real baud rate and error for both BRGH rows, with UxMODE, UxSTA
 ''' and UxBRG as code.
 ''' </summary>
 Public Class UartTests
