@@ -9,17 +9,17 @@ Public Class WelcomeForm
     End Sub
     Private Sub RefreshLang()
         Select Case MyVar.Lang
-            Case 1 'ENG
+            Case MyVar.ENG
                 Me.Text = "Welcome"
                 GroupCompiler.Text = "Select the Compiler"
                 GroupLang.Text = "Interface Language"
 
-            Case 2 'UKR
+            Case MyVar.UKR
                 Me.Text = "Привіт"
                 GroupCompiler.Text = "Виберіть Компілятор"
                 GroupLang.Text = "Мова Інтерфейсу"
 
-            Case 3 'RUS
+            Case MyVar.RUS
                 Me.Text = "Привет"
                 GroupCompiler.Text = "Выберите Компилятор"
                 GroupLang.Text = "Язык Интерфейса"
@@ -42,25 +42,24 @@ Public Class WelcomeForm
 
         ' Zero means unset and falls back to Firewing. Any value outside 1 to 3 leaves no button
         ' checked.
-        If MyVar.Compiler = 0 Then MyVar.Compiler = 1
+        If MyVar.Compiler = 0 Then MyVar.Compiler = MyVar.Firewing
 
-        ' Compiler codes do not follow the on-screen order: 1 is Firewing, 2 is C, 3 is
-        ' MikroBasic.
+        ' Compiler codes do not follow the on-screen order: Firewing, C, then MikroBasic.
         Select Case MyVar.Compiler
-            Case 1
+            Case MyVar.Firewing
                 RadioFire.Checked = True
-            Case 3
+            Case MyVar.MikroBas
                 RadioMikro.Checked = True
-            Case 2
+            Case MyVar.Cc
                 RadioC.Checked = True
         End Select
-        If MyVar.Lang = 0 Then MyVar.Lang = 1
+        If MyVar.Lang = 0 Then MyVar.Lang = MyVar.ENG
         Select Case MyVar.Lang
-            Case 1
+            Case MyVar.ENG
                 RadioENG.Checked = True
-            Case 2
+            Case MyVar.UKR
                 RadioUKR.Checked = True
-            Case 3
+            Case MyVar.RUS
                 RadioRUS.Checked = True
         End Select
 
@@ -71,21 +70,21 @@ Public Class WelcomeForm
         ' Reads whichever button is checked, not the sender. If none is checked, the stored value
         ' stays unchanged.
         If RadioFire.Checked Then
-            MyVar.Compiler = 1
+            MyVar.Compiler = MyVar.Firewing
         ElseIf RadioMikro.Checked Then
-            MyVar.Compiler = 3
+            MyVar.Compiler = MyVar.MikroBas
         ElseIf RadioC.Checked Then
-            MyVar.Compiler = 2
+            MyVar.Compiler = MyVar.Cc
         End If
     End Sub
 
     Private Sub RadioLang_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioENG.CheckedChanged, RadioUKR.CheckedChanged, RadioRUS.CheckedChanged
         If RadioENG.Checked Then
-            MyVar.Lang = 1
+            MyVar.Lang = MyVar.ENG
         ElseIf RadioUKR.Checked Then
-            MyVar.Lang = 2
+            MyVar.Lang = MyVar.UKR
         ElseIf RadioRUS.Checked Then
-            MyVar.Lang = 3
+            MyVar.Lang = MyVar.RUS
         End If
         RefreshLang()
     End Sub
