@@ -140,8 +140,8 @@ Partial Class FormMain
     Friend WithEvents TextBoxBaudIn As System.Windows.Forms.TextBox
     Friend WithEvents LabelBRG1 As System.Windows.Forms.Label
     Friend WithEvents LabelBRG0 As System.Windows.Forms.Label
-    Friend WithEvents LabelBaurR1 As System.Windows.Forms.Label
-    Friend WithEvents LabelBaurR0 As System.Windows.Forms.Label
+    Friend WithEvents LabelBaudR1 As System.Windows.Forms.Label
+    Friend WithEvents LabelBaudR0 As System.Windows.Forms.Label
     Friend WithEvents LabelBaudErr1 As System.Windows.Forms.Label
     Friend WithEvents LabelBaudErr0 As System.Windows.Forms.Label
     Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox

@@ -937,7 +937,7 @@ Partial Public Class FormMain
         'GroupBox17
         '
         Me.GroupBox17.Controls.Add(Me.LabelBRG1)
-        Me.GroupBox17.Controls.Add(Me.LabelBaurR1)
+        Me.GroupBox17.Controls.Add(Me.LabelBaudR1)
         Me.GroupBox17.Controls.Add(Me.LabelBaudErr1)
         Me.GroupBox17.Controls.Add(Me.RadioButtonBRGH1)
         Me.GroupBox17.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
@@ -958,15 +958,15 @@ Partial Public Class FormMain
         Me.LabelBRG1.TabIndex = 4
         Me.LabelBRG1.Text = "UxBRG= 000000"
         '
-        'LabelBaurR1
+        'LabelBaudR1
         '
-        Me.LabelBaurR1.AutoSize = True
-        Me.LabelBaurR1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.LabelBaurR1.Location = New System.Drawing.Point(179, 23)
-        Me.LabelBaurR1.Name = "LabelBaurR1"
-        Me.LabelBaurR1.Size = New System.Drawing.Size(112, 15)
-        Me.LabelBaurR1.TabIndex = 6
-        Me.LabelBaurR1.Text = "BAUD= 0000000"
+        Me.LabelBaudR1.AutoSize = True
+        Me.LabelBaudR1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.LabelBaudR1.Location = New System.Drawing.Point(179, 23)
+        Me.LabelBaudR1.Name = "LabelBaudR1"
+        Me.LabelBaudR1.Size = New System.Drawing.Size(112, 15)
+        Me.LabelBaudR1.TabIndex = 6
+        Me.LabelBaudR1.Text = "BAUD= 0000000"
         '
         'LabelBaudErr1
         '
@@ -993,7 +993,7 @@ Partial Public Class FormMain
         'GroupBox16
         '
         Me.GroupBox16.Controls.Add(Me.LabelBRG0)
-        Me.GroupBox16.Controls.Add(Me.LabelBaurR0)
+        Me.GroupBox16.Controls.Add(Me.LabelBaudR0)
         Me.GroupBox16.Controls.Add(Me.LabelBaudErr0)
         Me.GroupBox16.Controls.Add(Me.RadioButtonBRGH0)
         Me.GroupBox16.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
@@ -1013,14 +1013,14 @@ Partial Public Class FormMain
         Me.LabelBRG0.TabIndex = 3
         Me.LabelBRG0.Text = "UxBRG= 000000"
         '
-        'LabelBaurR0
+        'LabelBaudR0
         '
-        Me.LabelBaurR0.AutoSize = True
-        Me.LabelBaurR0.Location = New System.Drawing.Point(179, 25)
-        Me.LabelBaurR0.Name = "LabelBaurR0"
-        Me.LabelBaurR0.Size = New System.Drawing.Size(112, 15)
-        Me.LabelBaurR0.TabIndex = 5
-        Me.LabelBaurR0.Text = "BAUD= 0000000"
+        Me.LabelBaudR0.AutoSize = True
+        Me.LabelBaudR0.Location = New System.Drawing.Point(179, 25)
+        Me.LabelBaudR0.Name = "LabelBaudR0"
+        Me.LabelBaudR0.Size = New System.Drawing.Size(112, 15)
+        Me.LabelBaudR0.TabIndex = 5
+        Me.LabelBaudR0.Text = "BAUD= 0000000"
         '
         'LabelBaudErr0
         '

@@ -153,12 +153,12 @@ Partial Public Class FormMain
         Me.GroupBoxResUART = New System.Windows.Forms.GroupBox
         Me.GroupBox17 = New System.Windows.Forms.GroupBox
         Me.LabelBRG1 = New System.Windows.Forms.Label
-        Me.LabelBaurR1 = New System.Windows.Forms.Label
+        Me.LabelBaudR1 = New System.Windows.Forms.Label
         Me.LabelBaudErr1 = New System.Windows.Forms.Label
         Me.RadioButtonBRGH1 = New System.Windows.Forms.RadioButton
         Me.GroupBox16 = New System.Windows.Forms.GroupBox
         Me.LabelBRG0 = New System.Windows.Forms.Label
-        Me.LabelBaurR0 = New System.Windows.Forms.Label
+        Me.LabelBaudR0 = New System.Windows.Forms.Label
         Me.LabelBaudErr0 = New System.Windows.Forms.Label
         Me.RadioButtonBRGH0 = New System.Windows.Forms.RadioButton
         Me.GroupBoxBaud = New System.Windows.Forms.GroupBox
@@ -1408,8 +1408,8 @@ Partial Public Class FormMain
         If ReadNumber(TextBoxBaudIn.Text, rate) AndAlso rate >= 1 AndAlso rate <= UInteger.MaxValue Then MyVar.BaudIN = CUInt(rate)
         Dim x As Integer = CheckedNr(RadioButtonUa1, RadioButtonUa2, RadioButtonUa3, RadioButtonUa4)
         MyVar.UARTNr = CByte(x)
-        Dim ok0 As Boolean = BaudRow(16, MyVar.BRG0, MyVar.BaudROZR0, MyVar.BaudErr0, LabelBRG0, LabelBaurR0, LabelBaudErr0)
-        Dim ok1 As Boolean = BaudRow(4, MyVar.BRG1, MyVar.BaudROZR1, MyVar.BaudErr1, LabelBRG1, LabelBaurR1, LabelBaudErr1)
+        Dim ok0 As Boolean = BaudRow(16, MyVar.BRG0, MyVar.BaudROZR0, MyVar.BaudErr0, LabelBRG0, LabelBaudR0, LabelBaudErr0)
+        Dim ok1 As Boolean = BaudRow(4, MyVar.BRG1, MyVar.BaudROZR1, MyVar.BaudErr1, LabelBRG1, LabelBaudR1, LabelBaudErr1)
         MyVar.BRGH = If(RadioButtonBRGH1.Checked, 1, 0)
         MyVar.STSEL = If(RadioButtonStop2.Checked, 1, 0)
         MyVar.URXINV = If(RadioButtonRxL.Checked, 1, 0)

@@ -14,10 +14,10 @@ Public Class UartTests
         Dim main As FormMain = ShowUart()
         main.ComboBoxUARTSp.SelectedItem = "115200"
         Assert.Equal("UxBRG= 37", main.LabelBRG0.Text)
-        Assert.Equal("BAUD= 115132", main.LabelBaurR0.Text)
+        Assert.Equal("BAUD= 115132", main.LabelBaudR0.Text)
         Assert.Equal("Err= -0.06%", main.LabelBaudErr0.Text)
         Assert.Equal("UxBRG= 151", main.LabelBRG1.Text)
-        Assert.Equal("BAUD= 115132", main.LabelBaurR1.Text)
+        Assert.Equal("BAUD= 115132", main.LabelBaudR1.Text)
         Assert.Equal("Err= -0.06%", main.LabelBaudErr1.Text)
 
         main.RadioButtonUa2.Checked = True
@@ -38,7 +38,7 @@ Public Class UartTests
         Dim main As FormMain = ShowUart()
         main.TextBoxBaudIn.Text = "200"
         Assert.Equal("UxBRG= 87499", main.LabelBRG1.Text)
-        Assert.Equal("BAUD= out of range", main.LabelBaurR1.Text)
+        Assert.Equal("BAUD= out of range", main.LabelBaudR1.Text)
         Assert.Equal("UxBRG= 21874", main.LabelBRG0.Text)
         Assert.Equal("Err= 0.00%", main.LabelBaudErr0.Text)
         Assert.Contains("U1BRG = 21874", main.TextBoxUART.Text)
@@ -48,7 +48,7 @@ Public Class UartTests
 
         main.TextBoxBaudIn.Text = "10000000"
         Assert.Equal("UxBRG= -1", main.LabelBRG0.Text)
-        Assert.Equal("BAUD= out of range", main.LabelBaurR0.Text)
+        Assert.Equal("BAUD= out of range", main.LabelBaudR0.Text)
     End Sub
 
     <Fact>
